@@ -1,0 +1,7 @@
+Partial Class myPNDBDataSet
+
+    Partial Class tblOptionDataTable
+
+    End Class
+
+End Class
