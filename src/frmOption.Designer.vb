@@ -1,5 +1,9 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class frmOption
     Inherits System.Windows.Forms.Form
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
 
     'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
     'Windows フォーム デザイナーを使用して変更できます。  
@@ -1542,4 +1546,89 @@ Partial Class frmOption
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents MyPNDBDataSet As myPNDBDataSet
+    Friend WithEvents TblOptionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TblOptionTableAdapter As myPNDBpc.myPNDBDataSetTableAdapters.tblOptionTableAdapter
+    Friend WithEvents DateTime3WitdhNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DateTime2WitdhNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DateTime1WitdhNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tbxDateTime3Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxDateTime2Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxDateTime1Name As System.Windows.Forms.TextBox
+    Friend WithEvents nudTitle6Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudTitle5Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudTitle4Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudTitle3Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudTitle2Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudTitle1Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tbxTitle6Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxTitle5Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxTitle4Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxTitle3Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxTitle2Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxTitle1Name As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage5 As System.Windows.Forms.TabPage
+    Friend WithEvents Template1TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cbxSortKey3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey1 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey3Name As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey2Name As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey1Name As System.Windows.Forms.ComboBox
+    Friend WithEvents FontSize1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbFontName1 As System.Windows.Forms.ComboBox
+    Friend WithEvents FontStile1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxDateTime3Auto As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxDateTime2Auto As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxDateTime1Auto As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbSave As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents TabPage6 As System.Windows.Forms.TabPage
+    Friend WithEvents txbRegiKey As System.Windows.Forms.TextBox
+    Friend WithEvents lblRegist As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents rbtOpenSelect As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtOpenAuto As System.Windows.Forms.RadioButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents tsbCopy As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tsmSelectAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmCut As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmPaste As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmUndo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tbxTitle8Name As System.Windows.Forms.TextBox
+    Friend WithEvents tbxTitle7Name As System.Windows.Forms.TextBox
+    Friend WithEvents nudTitle8Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudTitle7Witdh As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tsbInport As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tsmExport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btnDateWidth As System.Windows.Forms.Button
+    Friend WithEvents DateTimeViewPositionComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents btnTextWidth As System.Windows.Forms.Button
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents nudTabWidth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Note1NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents cbxSortKey4 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey4Name As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey5 As System.Windows.Forms.ComboBox
+    Friend WithEvents cbxSortKey5Name As System.Windows.Forms.ComboBox
+    Friend WithEvents btnFontAdd As System.Windows.Forms.Button
+    Friend WithEvents btnFontDel As System.Windows.Forms.Button
+    Friend WithEvents lblStartWindowManualHeight As System.Windows.Forms.Label
+    Friend WithEvents lblStartWindowManualPosition As System.Windows.Forms.Label
+    Friend WithEvents nudStartWindowManualHeight As System.Windows.Forms.NumericUpDown
+    Friend WithEvents cmbStartWindowManualPosition As System.Windows.Forms.ComboBox
+    Friend WithEvents lblWindowPosition As System.Windows.Forms.Label
+    Friend WithEvents chkWindowAutoWidth As System.Windows.Forms.CheckBox
+    Friend WithEvents chkWindowMode As System.Windows.Forms.CheckBox
 End Class

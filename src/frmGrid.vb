@@ -1,0 +1,125 @@
+Public Class frmGrid
+
+    ' The records' table, for its new-row and column-changed events.
+    Private WithEvents tblPNDB As myPNDBDataSet.tblPNDBDataTable
+
+    Private Sub frmGrid_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Dim fileName As String = My.Settings.LastFile
+
+        'データファイルを開く
+        If Not (My.Settings.OpenAuto AndAlso IO.File.Exists(fileName)) Then
+            If Me.OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
+                Me.Close()
+                Return
+            End If
+            fileName = Me.OpenFileDialog1.FileName
+        End If
+        myConStr = "Data Source=" & fileName
+        My.Settings.LastFile = fileName
+
+        tblPNDB = Me.MyPNDBDataSet.tblPNDB
+        Me.TblPNDBTableAdapter.Connection.ConnectionString = myConStr
+        Me.TblPNDBTableAdapter.Fill(tblPNDB)
+        ShowOption()
+    End Sub
+
+    ' Reads tblOption row 1 and shows the grid as it says: names, widths, date position, font and sort.
+    Private Sub ShowOption()
+        Dim r As myPNDBpc.myPNDBDataSet.tblOptionRow
+        Dim names As New List(Of String)({"Title1", "Title2", "Title3", "Title4", "Title5", "Title6", "Title7", "Title8", "Note1"})
+        Dim dates As String() = {"DateTime1", "DateTime2", "DateTime3"}
+        Dim sortKeys As New List(Of String)
+
+        Me.TblOptionTableAdapter.Connection.ConnectionString = myConStr
+        Me.TblOptionTableAdapter.Fill(Me.MyPNDBDataSet.tblOption)
+        r = Me.MyPNDBDataSet.tblOption.FindByOptionID(1)
+
+        '項目名と列幅 (幅 0 は非表示)
+        For Each col As DataGridViewColumn In Me.DataGridView1.Columns
+            col.HeaderText = r(col.Name & "Name")
+            If col.Name <> "Note1" Then
+                col.Visible = r(col.Name & "WitdhPC") > 0
+                If col.Visible Then col.Width = r(col.Name & "WitdhPC")
+            End If
+        Next
+
+        Me.DataGridView1.DefaultCellStyle.Font = OptionFont(r)
+        Me.DataGridView1.RowTemplate.Height = Me.DataGridView1.DefaultCellStyle.Font.Height + 10
+
+        '日時の項目位置
+        Select Case r.DateTimeViewPosition
+            Case "中間"
+                names.InsertRange(8, dates)
+            Case "最後"
+                names.AddRange(dates)
+            Case Else
+                names.InsertRange(0, dates)
+        End Select
+        ' The columns are put back in that order, each given its place while out of the grid.
+        Dim columns As DataGridViewColumn() = (From name In names Select Me.DataGridView1.Columns(name)).ToArray()
+        Me.DataGridView1.DataSource = Nothing
+        Me.DataGridView1.Columns.Clear()
+        For i As Integer = 0 To columns.Length - 1
+            columns(i).DisplayIndex = i
+        Next
+        Me.DataGridView1.Columns.AddRange(columns)
+        Me.DataGridView1.DataSource = Me.TblPNDBBindingSource
+
+        '並替: 日時N は DateTimeN、文字N は TitleN
+        Dim sortNames As String() = {r.SortKey1Name, r.SortKey2Name, r.SortKey3Name, r.DateTimeNameViewText1, r.TitleNameViewText1}
+        Dim sortOrders As String() = {r.SortKey1, r.SortKey2, r.SortKey3, r.DateTimeNameViewText2, r.TitleNameViewText2}
+        For i As Integer = 0 To sortNames.Length - 1
+            If sortNames(i) <> "" Then
+                sortKeys.Add(sortNames(i).Replace("日時", "DateTime").Replace("文字", "Title") & If(sortOrders(i) = "降順", " DESC", " ASC"))
+            End If
+        Next
+        Me.TblPNDBBindingSource.Sort = String.Join(", ", sortKeys)
+    End Sub
+
+    ' The date columns whose DateTimeNAuto is one of the modes given.
+    Private Function AutoDates(ByVal ParamArray modes As String()) As String()
+        Dim r As myPNDBpc.myPNDBDataSet.tblOptionRow = Me.MyPNDBDataSet.tblOption.FindByOptionID(1)
+        Return (From name In {"DateTime1", "DateTime2", "DateTime3"} Where modes.Contains(r(name & "Auto")) Select name).ToArray()
+    End Function
+
+    Private Sub tblPNDB_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs) Handles tblPNDB.TableNewRow
+        e.Row("PNDBID") = tblPNDB.NextPNDBID()
+        e.Row("Note1") = Me.MyPNDBDataSet.tblOption.FindByOptionID(1).Template1
+        For Each name As String In AutoDates("作成時", "更新時")
+            e.Row(name) = Now
+        Next
+    End Sub
+
+    Private Sub tblPNDB_ColumnChanged(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs) Handles tblPNDB.ColumnChanged
+        Dim updated As String() = AutoDates("更新時")
+        ' Setting an update date changes a column too; that change sets nothing more.
+        If Not updated.Contains(e.Column.ColumnName) Then
+            For Each name As String In updated
+                e.Row(name) = Now
+            Next
+        End If
+    End Sub
+
+    ' Ends the edit and writes the records to the data file.
+    Private Sub SaveData()
+        Me.DataGridView1.EndEdit()
+        Me.TblPNDBBindingSource.EndEdit()
+        Me.TblPNDBTableAdapter.Update(Me.MyPNDBDataSet.tblPNDB)
+    End Sub
+
+    Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click
+        SaveData()
+    End Sub
+
+    ' A new record, with the defaults of tblPNDB_TableNewRow, for the user to fill in the grid.
+    Private Sub tsbAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbAdd.Click
+        Dim row As myPNDBDataSet.tblPNDBRow = tblPNDB.NewtblPNDBRow()
+        tblPNDB.AddtblPNDBRow(row)
+        Me.TblPNDBBindingSource.Position = Me.TblPNDBBindingSource.Find("PNDBID", row.PNDBID)
+    End Sub
+
+    Private Sub frmGrid_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        SaveData()
+    End Sub
+
+End Class
