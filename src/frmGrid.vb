@@ -21,6 +21,33 @@ Public Class frmGrid
         Me.TblPNDBTableAdapter.Connection.ConnectionString = myConStr
         Me.TblPNDBTableAdapter.Fill(tblPNDB)
         ShowOption()
+
+        '起動時のウィンドウ
+        If My.Settings.WindowMode Then
+            If Not My.Settings.WindowBounds.IsEmpty Then
+                Me.StartPosition = FormStartPosition.Manual
+                Me.Bounds = My.Settings.WindowBounds
+            End If
+        Else
+            PlaceWindow(My.Settings.StartWindowManualPosition, My.Settings.StartWindowManualHeight, My.Settings.WindowAutoWidth)
+        End If
+    End Sub
+
+    ' Places the window at position (右上 … 左下, on the screen's working area), height (0 keeps it) and, with fitWidth, the width of the grid's visible columns.
+    Private Sub PlaceWindow(ByVal position As String, ByVal height As Integer, ByVal fitWidth As Boolean)
+        Dim area As Rectangle = Screen.FromControl(Me).WorkingArea
+        If height > 0 Then
+            Me.Height = height
+        End If
+        If fitWidth Then
+            Dim columnsWidth As Integer = (From c As DataGridViewColumn In Me.DataGridView1.Columns Where c.Visible Select c.Width).Sum()
+            Me.Width += columnsWidth + Me.DataGridView1.RowHeadersWidth + SystemInformation.VerticalScrollBarWidth + 2 - Me.DataGridView1.Width
+        End If
+        If position <> "" Then
+            Me.StartPosition = FormStartPosition.Manual
+            Me.Left = area.Left + (area.Width - Me.Width) * If(position.StartsWith("右"), 2, If(position.StartsWith("左"), 0, 1)) \ 2
+            Me.Top = area.Top + (area.Height - Me.Height) * If(position.EndsWith("下"), 2, If(position.EndsWith("上"), 0, 1)) \ 2
+        End If
     End Sub
 
     ' Reads tblOption row 1 and shows the grid as it says: names, widths, date position, font and sort.
@@ -118,8 +145,18 @@ Public Class frmGrid
         Me.TblPNDBBindingSource.Position = Me.TblPNDBBindingSource.Find("PNDBID", row.PNDBID)
     End Sub
 
+    ' 設定: the pending edits are saved first; the settings are shown anew when the window closes.
+    Private Sub tsbOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOption.Click
+        SaveData()
+        Using f As New frmOption
+            f.ShowDialog(Me)
+        End Using
+        ShowOption()
+    End Sub
+
     Private Sub frmGrid_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         SaveData()
+        My.Settings.WindowBounds = If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
     End Sub
 
 End Class

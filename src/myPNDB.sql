@@ -84,7 +84,7 @@ CREATE TABLE tblPNDB (
 );
 
 INSERT INTO tblOption (
-    OptionID, DateTime1Name, DateTime2Name, DateTime3Name, Title1Name, Title2Name, Title3Name, Title4Name, Title5Name, Title6Name, Title7Name, Title8Name, Note1Name, DateTime1WitdhPC, DateTime2WitdhPC, DateTime3WitdhPC, Title1WitdhPC, Title2WitdhPC, Title3WitdhPC, Title4WitdhPC, Title5WitdhPC, Title6WitdhPC, Title7WitdhPC, Title8WitdhPC, FontStile1PC, DateTime1Auto, DateTime2Auto, DateTime3Auto, SortKey1, SortKey2, SortKey3, DateTimeNameViewText2, TitleNameViewText2, DateTimeViewPosition
+    OptionID, DateTime1Name, DateTime2Name, DateTime3Name, Title1Name, Title2Name, Title3Name, Title4Name, Title5Name, Title6Name, Title7Name, Title8Name, Note1Name, DateTime1WitdhPC, DateTime2WitdhPC, DateTime3WitdhPC, Title1WitdhPC, Title2WitdhPC, Title3WitdhPC, Title4WitdhPC, Title5WitdhPC, Title6WitdhPC, Title7WitdhPC, Title8WitdhPC, FontStile1PC, DateTime1Auto, DateTime2Auto, DateTime3Auto, SortKey1, SortKey2, SortKey3, DateTimeNameViewText2, TitleNameViewText2, DateTimeViewPosition, NoteNameViewText1
 ) VALUES (
-    1, '日時1', '日時2', '日時3', '文字1', '文字2', '文字3', '文字4', '文字5', '文字6', '文字7', '文字8', 'メモ', 100, 100, 100, 100, 100, 100, 100, 100, 100, 100, 100, '標準', 'しない', 'しない', 'しない', '昇順', '昇順', '昇順', '昇順', '昇順', '最初'
+    1, '日時1', '日時2', '日時3', '文字1', '文字2', '文字3', '文字4', '文字5', '文字6', '文字7', '文字8', 'メモ', 100, 100, 100, 100, 100, 100, 100, 100, 100, 100, 100, '標準', 'しない', 'しない', 'しない', '昇順', '昇順', '昇順', '昇順', '昇順', '最初', '1'
 );

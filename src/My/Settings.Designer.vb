@@ -51,6 +51,61 @@ Namespace My
                 Me("OpenAuto") = value
             End Set
         End Property
+
+        ' True: the main window opens where and as large as it was when it last closed (前回終了時の位置とサイズ).
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property WindowMode() As Boolean
+            Get
+                Return CType(Me("WindowMode"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("WindowMode") = value
+            End Set
+        End Property
+
+        ' True: the main window's width fits the grid's visible columns (一覧の幅に合わせる).
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("False")> _
+        Public Property WindowAutoWidth() As Boolean
+            Get
+                Return CType(Me("WindowAutoWidth"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("WindowAutoWidth") = value
+            End Set
+        End Property
+
+        ' Where the main window is placed at start (右上 … 左下); empty leaves it where the system puts it.
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property StartWindowManualPosition() As String
+            Get
+                Return CType(Me("StartWindowManualPosition"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("StartWindowManualPosition") = value
+            End Set
+        End Property
+
+        ' The main window's height at start; 0 keeps the designed height.
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0")> _
+        Public Property StartWindowManualHeight() As Integer
+            Get
+                Return CType(Me("StartWindowManualHeight"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("StartWindowManualHeight") = value
+            End Set
+        End Property
+
+        ' The main window's bounds when it last closed.
+        <Global.System.Configuration.UserScopedSettingAttribute(), Global.System.Configuration.DefaultSettingValueAttribute("0, 0, 0, 0")> _
+        Public Property WindowBounds() As Global.System.Drawing.Rectangle
+            Get
+                Return CType(Me("WindowBounds"), Global.System.Drawing.Rectangle)
+            End Get
+            Set(ByVal value As Global.System.Drawing.Rectangle)
+                Me("WindowBounds") = value
+            End Set
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _

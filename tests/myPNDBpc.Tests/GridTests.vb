@@ -15,7 +15,7 @@ Public Class GridTests
 
         options.Fill(data.tblOption)
         Dim r As myPNDBDataSet.tblOptionRow = data.tblOption.FindByOptionID(1)
-        Assert.Equal({"日時1", "文字8", "メモ", "標準", "しない", "昇順", "昇順", "最初"}, {r.DateTime1Name, r.Title8Name, r.Note1Name, r.FontStile1PC, r.DateTime3Auto, r.SortKey3, r.TitleNameViewText2, r.DateTimeViewPosition})
+        Assert.Equal({"日時1", "文字8", "メモ", "標準", "しない", "昇順", "昇順", "最初", "1"}, {r.DateTime1Name, r.Title8Name, r.Note1Name, r.FontStile1PC, r.DateTime3Auto, r.SortKey3, r.TitleNameViewText2, r.DateTimeViewPosition, r.NoteNameViewText1})
         Assert.Equal({100S, 100S, 0S}, {r.DateTime3WitdhPC, r.Title8WitdhPC, r.FontSize1PC})
         Assert.Equal("", r.FontName1PC)
         r.Title1Name = "名前"
