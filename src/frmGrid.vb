@@ -145,6 +145,32 @@ Public Class frmGrid
         Me.TblPNDBBindingSource.Position = Me.TblPNDBBindingSource.Find("PNDBID", row.PNDBID)
     End Sub
 
+    ' カレンダー: a date for the current cell of a date column, from the cell's date (today where it is empty).
+    Private Sub tsbCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCal.Click
+        Dim cell As DataGridViewCell = Me.DataGridView1.CurrentCell
+        If cell Is Nothing OrElse Not cell.OwningColumn.Name.StartsWith("DateTime") Then Return
+        Using f As New frmCal
+            If TypeOf cell.Value Is Date Then
+                f.MonthCalendar1.SelectionStart = cell.Value
+            End If
+            If f.ShowDialog(Me) = DialogResult.OK Then
+                cell.Value = f.MonthCalendar1.SelectionStart
+            End If
+        End Using
+    End Sub
+
+    ' リスト: one of the values that the current text column already holds, for its current cell.
+    Private Sub tsbList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbList.Click
+        Dim cell As DataGridViewCell = Me.DataGridView1.CurrentCell
+        If cell Is Nothing OrElse Not cell.OwningColumn.Name.StartsWith("Title") Then Return
+        Using f As New frmList
+            f.ListBox1.Items.AddRange((From r In tblPNDB.Select() Where Not r.IsNull(cell.OwningColumn.Name) AndAlso r(cell.OwningColumn.Name) <> "" Select value = CStr(r(cell.OwningColumn.Name)) Distinct Order By value).ToArray())
+            If f.ShowDialog(Me) = DialogResult.OK AndAlso f.ListBox1.SelectedItem IsNot Nothing Then
+                cell.Value = f.ListBox1.SelectedItem
+            End If
+        End Using
+    End Sub
+
     ' 設定: the pending edits are saved first; the settings are shown anew when the window closes.
     Private Sub tsbOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOption.Click
         SaveData()

@@ -16,6 +16,8 @@ Public Class frmList
 
         'データの表示設定
         Me.ListBox1.Font = OptionFont(r)
+        ' Mono keeps the designer's ItemHeight when the font changes; the items take the font's height.
+        Me.ListBox1.ItemHeight = Me.ListBox1.Font.Height + 10
 
     End Sub
 End Class

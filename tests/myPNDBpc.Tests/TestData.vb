@@ -43,7 +43,7 @@ Module TestData
     End Function
 
     ' Runs act on the modal dialog of type T once it shows; call it before the command that opens the dialog.
-    Sub WhenShown(Of T As Form)(ByVal act As Action(Of T))
+    Function WhenShown(Of T As Form)(ByVal act As Action(Of T)) As Timer
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
@@ -53,6 +53,7 @@ Module TestData
                                    End If
                                End Sub
         timer.Start()
-    End Sub
+        Return timer
+    End Function
 
 End Module
