@@ -171,12 +171,13 @@ Public Class frmGrid
         End Using
     End Sub
 
-    ' 設定: the pending edits are saved first; the settings are shown anew when the window closes.
+    ' 設定: the pending edits are saved first; the records (with any imported) and the settings are shown anew when the window closes.
     Private Sub tsbOption_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbOption.Click
         SaveData()
         Using f As New frmOption
             f.ShowDialog(Me)
         End Using
+        Me.TblPNDBTableAdapter.Fill(tblPNDB)
         ShowOption()
     End Sub
 

@@ -69,6 +69,79 @@ Public Class frmOption
         ActiveTextBox()?.Undo()
     End Sub
 
+    ' The columns of a CSV file, in their order.
+    Private ReadOnly csvColumns As String() = {"DateTime1", "DateTime2", "DateTime3", "Title1", "Title2", "Title3", "Title4", "Title5", "Title6", "Title7", "Title8", "Note1", "Tag1"}
+
+    ' Fills tblPNDB with the records of the data file; gives the adapter that writes them back.
+    Private Function FillRecords() As myPNDBDataSetTableAdapters.tblPNDBTableAdapter
+        Dim adapter As New myPNDBDataSetTableAdapters.tblPNDBTableAdapter
+        adapter.Connection.ConnectionString = myConStr
+        adapter.Fill(Me.MyPNDBDataSet.tblPNDB)
+        Return adapter
+    End Function
+
+    Private Sub tsmExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmExport.Click
+        Using dialog As New SaveFileDialog With {.Filter = "csvファイル|*.csv"}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then
+                ExportCsv(dialog.FileName)
+            End If
+        End Using
+    End Sub
+
+    ' csvへエクスポート: a line of the column names, then a line a record, in the system's default encoding.
+    Friend Sub ExportCsv(ByVal fileName As String)
+        FillRecords()
+        Using writer As New IO.StreamWriter(fileName, False, System.Text.Encoding.Default)
+            writer.WriteLine(String.Join(",", csvColumns))
+            For Each row As DataRow In Me.MyPNDBDataSet.tblPNDB.Rows
+                writer.WriteLine(String.Join(",", From name In csvColumns Select CsvField(row(name))))
+            Next
+        End Using
+    End Sub
+
+    ' A field: empty for null, a date as yyyy/MM/dd HH:mm:ss, quoted (quotes doubled) where it holds a comma, a quote or a line break.
+    Private Function CsvField(ByVal value As Object) As String
+        Dim text As String = value.ToString()
+        If TypeOf value Is Date Then
+            text = CDate(value).ToString("yyyy/MM/dd HH:mm:ss", Globalization.CultureInfo.InvariantCulture)
+        End If
+        If text.IndexOfAny({","c, """"c, ControlChars.Cr, ControlChars.Lf}) >= 0 Then
+            text = """" & text.Replace("""", """""") & """"
+        End If
+        Return text
+    End Function
+
+    Private Sub tsbInport_ButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbInport.ButtonClick
+        Using dialog As New OpenFileDialog With {.Filter = "csvファイル|*.csv"}
+            If dialog.ShowDialog(Me) = DialogResult.OK Then
+                ImportCsv(dialog.FileName)
+            End If
+        End Using
+    End Sub
+
+    ' 取込: each line after the first of such a file becomes a new record (an empty field is null), written to the data file.
+    Friend Sub ImportCsv(ByVal fileName As String)
+        Dim adapter As myPNDBDataSetTableAdapters.tblPNDBTableAdapter = FillRecords()
+        Dim table As myPNDBDataSet.tblPNDBDataTable = Me.MyPNDBDataSet.tblPNDB
+        Using parser As New FileIO.TextFieldParser(fileName, System.Text.Encoding.Default)
+            parser.SetDelimiters(",")
+            parser.TrimWhiteSpace = False
+            parser.ReadFields()
+            Do Until parser.EndOfData
+                Dim fields As String() = parser.ReadFields()
+                Dim row As myPNDBDataSet.tblPNDBRow = table.NewtblPNDBRow()
+                row.PNDBID = table.NextPNDBID()
+                For i As Integer = 0 To csvColumns.Length - 1
+                    If fields(i) <> "" Then
+                        row(csvColumns(i)) = fields(i)
+                    End If
+                Next
+                table.AddtblPNDBRow(row)
+            Loop
+        End Using
+        adapter.Update(table)
+    End Sub
+
     Private Sub rbtOpenAuto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbtOpenAuto.Click, rbtOpenSelect.Click
         My.Settings.OpenAuto = Me.rbtOpenAuto.Checked
     End Sub

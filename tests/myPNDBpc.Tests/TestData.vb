@@ -46,7 +46,7 @@ Module TestData
     Function WhenShown(Of T As Form)(ByVal act As Action(Of T)) As Timer
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
                                    If dialog IsNot Nothing Then
                                        timer.Dispose()
                                        act(dialog)
