@@ -182,6 +182,8 @@ Public Class frmGrid
     End Sub
 
     Private Sub frmGrid_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        ' Nothing was opened when the start was cancelled: nothing to save, no bounds to keep.
+        If tblPNDB Is Nothing Then Return
         SaveData()
         My.Settings.WindowBounds = If(Me.WindowState = FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
     End Sub

@@ -67,6 +67,7 @@ Public Class GridTests
             If openAuto Then IO.File.Delete(file)
             myPNDBpc.My.Settings.OpenAuto = openAuto
             myPNDBpc.My.Settings.LastFile = file
+            myPNDBpc.My.Settings.WindowBounds = New Rectangle(10, 20, 300, 200)
             Dim asked As Boolean = False
             WhenShown(Of Form)(Sub(dialog)
                                    asked = True
@@ -76,6 +77,7 @@ Public Class GridTests
                 grid.Show()
                 Assert.True(asked)
                 Assert.False(grid.Visible)
+                Assert.Equal(New Rectangle(10, 20, 300, 200), myPNDBpc.My.Settings.WindowBounds)
             End Using
         Next
     End Sub

@@ -3,12 +3,6 @@ Imports myPNDBpc
 ' The settings window as the main window opens it, and the 起動 tab's window settings applied at the main window's start.
 Public Class OptionTests
 
-    ' Opens 設定 on the main window and runs act in the settings window.
-    Private Sub InOptions(ByVal grid As frmGrid, ByVal act As Action(Of frmOption))
-        WhenShown(Of frmOption)(act)
-        grid.tsbOption.PerformClick()
-    End Sub
-
     <Fact>
     Public Sub SaveWritesRow1AndTheStartTabAndTheMainWindowAppliesThem()
         Dim file As String = NewDataFile()

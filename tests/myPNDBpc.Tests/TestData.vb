@@ -42,6 +42,12 @@ Module TestData
         Return grid
     End Function
 
+    ' Opens 設定 on the main window and runs act in the settings window.
+    Sub InOptions(ByVal grid As myPNDBpc.frmGrid, ByVal act As Action(Of myPNDBpc.frmOption))
+        WhenShown(Of myPNDBpc.frmOption)(act)
+        grid.tsbOption.PerformClick()
+    End Sub
+
     ' Runs act on the modal dialog of type T once it shows; call it before the command that opens the dialog.
     Function WhenShown(Of T As Form)(ByVal act As Action(Of T)) As Timer
         Dim timer As New Timer With {.Interval = 50}
