@@ -19,6 +19,7 @@ Public Class frmGrid
 
         tblPNDB = Me.MyPNDBDataSet.tblPNDB
         Me.TblPNDBTableAdapter.Connection.ConnectionString = myConStr
+        Me.TblOptionTableAdapter.Connection.ConnectionString = myConStr
         Me.TblPNDBTableAdapter.Fill(tblPNDB)
         ShowOption()
 
@@ -57,7 +58,6 @@ Public Class frmGrid
         Dim dates As String() = {"DateTime1", "DateTime2", "DateTime3"}
         Dim sortKeys As New List(Of String)
 
-        Me.TblOptionTableAdapter.Connection.ConnectionString = myConStr
         Me.TblOptionTableAdapter.Fill(Me.MyPNDBDataSet.tblOption)
         r = Me.MyPNDBDataSet.tblOption.FindByOptionID(1)
 
