@@ -13,6 +13,7 @@ Public Class EntryTests
             grid.DataGridView1.CurrentCell = cell
             WhenShown(Of frmCal)(Sub(f)
                                      Assert.Equal(Today, f.MonthCalendar1.SelectionStart.Date)
+                                     Assert.InRange(f.MonthCalendar1.Right, 0, f.ClientSize.Width)
                                      f.MonthCalendar1.SelectionStart = New Date(2026, 3, 5)
                                      f.btnOk.PerformClick()
                                  End Sub)
