@@ -127,6 +127,11 @@ Public Class frmGrid
         End If
     End Sub
 
+    ' Mono's grid ends the edit of an emptied date cell with the year 1, where .NET gives no date.
+    Private Sub tblPNDB_ColumnChanging(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs) Handles tblPNDB.ColumnChanging
+        If Date.MinValue.Equals(e.ProposedValue) Then e.ProposedValue = DBNull.Value
+    End Sub
+
     ' Ends the edit and writes the records to the data file.
     Private Sub SaveData()
         Me.DataGridView1.EndEdit()
@@ -149,6 +154,7 @@ Public Class frmGrid
     Private Sub tsbCal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbCal.Click
         Dim cell As DataGridViewCell = Me.DataGridView1.CurrentCell
         If cell Is Nothing OrElse Not cell.OwningColumn.Name.StartsWith("DateTime") Then Return
+        Me.DataGridView1.EndEdit()
         Using f As New frmCal
             If TypeOf cell.Value Is Date Then
                 f.MonthCalendar1.SelectionStart = cell.Value
@@ -163,6 +169,7 @@ Public Class frmGrid
     Private Sub tsbList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbList.Click
         Dim cell As DataGridViewCell = Me.DataGridView1.CurrentCell
         If cell Is Nothing OrElse Not cell.OwningColumn.Name.StartsWith("Title") Then Return
+        Me.DataGridView1.EndEdit()
         Using f As New frmList
             f.ListBox1.Items.AddRange((From r In tblPNDB.Select() Where Not r.IsNull(cell.OwningColumn.Name) AndAlso r(cell.OwningColumn.Name) <> "" Select value = CStr(r(cell.OwningColumn.Name)) Distinct Order By value).ToArray())
             If f.ShowDialog(Me) = DialogResult.OK AndAlso f.ListBox1.SelectedItem IsNot Nothing Then

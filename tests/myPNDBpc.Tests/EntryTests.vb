@@ -11,6 +11,7 @@ Public Class EntryTests
         Using grid As frmGrid = OpenGrid(file)
             Dim cell As DataGridViewCell = grid.DataGridView1.Rows(0).Cells("DateTime1")
             grid.DataGridView1.CurrentCell = cell
+            grid.DataGridView1.BeginEdit(False)
             WhenShown(Of frmCal)(Sub(f)
                                      Assert.Equal(Today, f.MonthCalendar1.SelectionStart.Date)
                                      Assert.InRange(f.MonthCalendar1.Right, 0, f.ClientSize.Width)
@@ -41,6 +42,7 @@ Public Class EntryTests
         Using grid As frmGrid = OpenGrid(file)
             Dim cell As DataGridViewCell = grid.DataGridView1.Rows(5).Cells("Title2")
             grid.DataGridView1.CurrentCell = cell
+            grid.DataGridView1.BeginEdit(False)
             WhenShown(Of frmList)(Sub(f)
                                       Assert.Equal({"a", "b", "なし"}, f.ListBox1.Items.Cast(Of String)())
                                       Assert.Equal(FontStyle.Bold, f.ListBox1.Font.Style)
