@@ -61,12 +61,12 @@ Public Class frmGrid
         Me.TblOptionTableAdapter.Fill(Me.MyPNDBDataSet.tblOption)
         r = Me.MyPNDBDataSet.tblOption.FindByOptionID(1)
 
-        '項目名と列幅 (幅 0 は非表示)
+        '項目名と列幅 (幅 0 は非表示、最小幅に満たない幅は最小幅)
         For Each col As DataGridViewColumn In Me.DataGridView1.Columns
             col.HeaderText = r(col.Name & "Name")
             If col.Name <> "Note1" Then
                 col.Visible = r(col.Name & "WitdhPC") > 0
-                If col.Visible Then col.Width = r(col.Name & "WitdhPC")
+                If col.Visible Then col.Width = Math.Max(CInt(r(col.Name & "WitdhPC")), col.MinimumWidth)
             End If
         Next
 
@@ -130,6 +130,12 @@ Public Class frmGrid
     ' Mono's grid ends the edit of an emptied date cell with the year 1, where .NET gives no date.
     Private Sub tblPNDB_ColumnChanging(ByVal sender As Object, ByVal e As System.Data.DataColumnChangeEventArgs) Handles tblPNDB.ColumnChanging
         If Date.MinValue.Equals(e.ProposedValue) Then e.ProposedValue = DBNull.Value
+    End Sub
+
+    ' The edit box takes no more text than the record's column holds (MaxLength; none for a date).
+    Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
+        Dim limit As Integer = tblPNDB.Columns(Me.DataGridView1.CurrentCell.OwningColumn.DataPropertyName).MaxLength
+        CType(e.Control, TextBox).MaxLength = If(limit > 0, limit, 32767)
     End Sub
 
     ' Ends the edit and writes the records to the data file.

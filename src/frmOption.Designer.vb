@@ -1220,6 +1220,7 @@ Partial Class frmOption
         Me.cmbFontName1.FormattingEnabled = True
         Me.cmbFontName1.ImeMode = System.Windows.Forms.ImeMode.Hiragana
         Me.cmbFontName1.Location = New System.Drawing.Point(111, 28)
+        Me.cmbFontName1.MaxLength = 20
         Me.cmbFontName1.Name = "cmbFontName1"
         Me.cmbFontName1.Size = New System.Drawing.Size(164, 23)
         Me.cmbFontName1.TabIndex = 2

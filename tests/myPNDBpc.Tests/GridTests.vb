@@ -85,7 +85,7 @@ Public Class GridTests
     <Fact>
     Public Sub GridShowsNamesWidthsAndDatePositionOfTheSettings()
         Dim file As String = NewDataFile()
-        Exec(file, "UPDATE tblOption SET Title1Name = @p0, Note1Name = @p1, Title2WitdhPC = 0, DateTime3WitdhPC = 150", "名前", "備考")
+        Exec(file, "UPDATE tblOption SET Title1Name = @p0, Note1Name = @p1, Title2WitdhPC = 0, DateTime3WitdhPC = 150, Title4WitdhPC = 3", "名前", "備考")
         Dim expected As New Dictionary(Of String, String) From {
             {"最初", "DateTime1 DateTime2 DateTime3 Title1 Title2 Title3 Title4 Title5 Title6 Title7 Title8 Note1"},
             {"中間", "Title1 Title2 Title3 Title4 Title5 Title6 Title7 Title8 DateTime1 DateTime2 DateTime3 Note1"},
@@ -98,7 +98,7 @@ Public Class GridTests
                 Assert.Equal({"名前", "日時3", "備考"}, {columns("Title1").HeaderText, columns("DateTime3").HeaderText, columns("Note1").HeaderText})
                 Assert.False(columns("Title2").Visible)
                 Assert.True(columns("Title3").Visible)
-                Assert.Equal({150, 100}, {columns("DateTime3").Width, columns("Title3").Width})
+                Assert.Equal({150, 100, columns("Title4").MinimumWidth}, {columns("DateTime3").Width, columns("Title3").Width, columns("Title4").Width})
             End Using
         Next
     End Sub
@@ -161,6 +161,13 @@ Public Class GridTests
             row.Cells("Title1").Value = "new"
             Assert.Equal(created, record("DateTime1"))
             Assert.InRange(CDate(record("DateTime2")), edited, Now)
+            ' The edit box takes no more than the column holds.
+            For Each limit In {New With {.Name = "Title1", .Length = 200}, New With {.Name = "Note1", .Length = 4000}, New With {.Name = "DateTime1", .Length = 32767}}
+                grid.DataGridView1.CurrentCell = row.Cells(limit.Name)
+                grid.DataGridView1.BeginEdit(True)
+                Assert.Equal(limit.Length, CType(grid.DataGridView1.EditingControl, TextBox).MaxLength)
+                grid.DataGridView1.EndEdit()
+            Next
             grid.tsbSave.PerformClick()
         End Using
         Assert.Equal("new", Exec(file, "SELECT Title1 FROM tblPNDB WHERE PNDBID = 8"))

@@ -7,6 +7,7 @@ Public Class OptionTests
     Public Sub SaveWritesRow1AndTheStartTabAndTheMainWindowAppliesThem()
         Dim file As String = NewDataFile()
         myPNDBpc.My.Settings.WindowMode = True
+        Dim tooLong As New List(Of String)
         Using grid As frmGrid = OpenGrid(file)
             InOptions(grid, Sub(f)
                                 Assert.Equal({"日時1", "最初"}, {f.tbxDateTime1Name.Text, f.DateTimeViewPositionComboBox.Text})
@@ -22,9 +23,17 @@ Public Class OptionTests
                                 f.nudStartWindowManualHeight.Value = 300
                                 f.tsbSave.PerformClick()
                                 f.tsbClose.PerformClick()
+                                ' The boxes that take more text than their columns hold.
+                                For Each b As Binding In f.TblOptionBindingSource.CurrencyManager.Bindings
+                                    Dim box As Object = b.Control
+                                    If TypeOf box Is TextBox OrElse TypeOf box Is ComboBox AndAlso box.DropDownStyle = ComboBoxStyle.DropDown Then
+                                        If box.MaxLength < 1 OrElse box.MaxLength > f.MyPNDBDataSet.tblOption.Columns(b.BindingMemberInfo.BindingField).MaxLength Then tooLong.Add(b.BindingMemberInfo.BindingField)
+                                    End If
+                                Next
                             End Sub)
             Assert.Equal("名前", grid.DataGridView1.Columns("Title1").HeaderText)
         End Using
+        Assert.Empty(tooLong)
         Assert.Equal("名前", Exec(file, "SELECT Title1Name FROM tblOption WHERE OptionID = 1"))
         Assert.Equal("8", Exec(file, "SELECT NoteNameViewText1 FROM tblOption WHERE OptionID = 1"))
         Assert.False(myPNDBpc.My.Settings.WindowMode)
