@@ -7,7 +7,6 @@ Module modCommon
     Public Function OptionFont(ByVal r As myPNDBpc.myPNDBDataSet.tblOptionRow) As Font
         Dim fontName As String
         Dim fontSize As Integer
-        Dim fontStile As String
 
         ' An empty name, like a size of 0 below, means unset and takes the default.
         If r.FontName1PC = "" Then
@@ -21,8 +20,7 @@ Module modCommon
             fontSize = r.FontSize1PC
         End If
 
-        fontStile = r.FontStile1PC
-        Select Case fontStile
+        Select Case r.FontStile1PC
             ' Any other style text, empty included, falls to Regular.
             Case "太字"
                 Return New Font(fontName, fontSize, FontStyle.Bold)
